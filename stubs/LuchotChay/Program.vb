@@ -8,7 +8,8 @@ Module Program
     Sub Main(args As String())
         Dim places As New Dictionary(Of String, String())
         For Each line In File.ReadLines(Path.Combine(AppContext.BaseDirectory, "places.csv")).Skip(1)
-            places(line.Split(","c)(0)) = line.Split(","c)
+            Dim fields = line.Split(","c)
+            places(fields(0)) = fields
         Next
         Dim resx = Path.GetFullPath(args(0))
         Dim hebrew As New HebrewCalendar()
@@ -20,11 +21,13 @@ Module Program
             Dim place = places(String.Join("_", parts, 0, parts.Length - 3))
             Dim year = CInt(parts(parts.Length - 2))
             Dim sunset = parts(parts.Length - 1) = "Sunset"
+            Dim latitude = Double.Parse(place(1), CultureInfo.InvariantCulture)
+            Dim longitude = Double.Parse(place(2), CultureInfo.InvariantCulture)
             Dim zone = TimeZoneInfo.FindSystemTimeZoneById(place(3))
             Dim table As New StringBuilder(If(sunset, "date,sunset", "date,sunrise") & vbLf)
             Dim day = hebrew.ToDateTime(year, 1, 1, 0, 0, 0, 0)
             While day < hebrew.ToDateTime(year + 1, 1, 1, 0, 0, 0, 0)
-                Dim utc = day.AddMinutes(SunTime(day, Double.Parse(place(1), CultureInfo.InvariantCulture), Double.Parse(place(2), CultureInfo.InvariantCulture), sunset))
+                Dim utc = day.AddMinutes(SunTime(day, latitude, longitude, sunset))
                 table.Append(day.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture) & "," & TimeZoneInfo.ConvertTimeFromUtc(utc, zone).ToString("HH:mm:ss", CultureInfo.InvariantCulture) & vbLf)
                 day = day.AddDays(1)
             End While
