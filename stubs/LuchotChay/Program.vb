@@ -26,7 +26,8 @@ Module Program
             Dim zone = TimeZoneInfo.FindSystemTimeZoneById(place(3))
             Dim table As New StringBuilder(If(sunset, "date,sunset", "date,sunrise") & vbLf)
             Dim day = hebrew.ToDateTime(year, 1, 1, 0, 0, 0, 0)
-            While day < hebrew.ToDateTime(year + 1, 1, 1, 0, 0, 0, 0)
+            Dim nextYear = hebrew.ToDateTime(year + 1, 1, 1, 0, 0, 0, 0)
+            While day < nextYear
                 Dim utc = day.AddMinutes(SunTime(day, latitude, longitude, sunset))
                 table.Append(day.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture) & "," & TimeZoneInfo.ConvertTimeFromUtc(utc, zone).ToString("HH:mm:ss", CultureInfo.InvariantCulture) & vbLf)
                 day = day.AddDays(1)
